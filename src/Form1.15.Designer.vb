@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents MetroTabItem2 As DevComponents.DotNetBar.Metro.MetroTabItem
+    Friend WithEvents MetroShell1 As DevComponents.DotNetBar.Metro.MetroShell
+    Friend WithEvents TabItem1 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel17 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Stats18 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats17 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats16 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats15 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats14 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats13 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats12 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats11 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats10 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats9 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats8 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats7 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats6 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats5 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats4 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats3 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats2 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents Stats1 As WWE_2K16_Save_Editor.Stats
+    Friend WithEvents TabControlPanel7 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Team_Offsets As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents TabControlPanel27 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabControlPanel26 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TabControlPanel15 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabControl1 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem3 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents Load_btn As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Save_btn As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TabControl2 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TabItem4 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents Stat_1 As MetroFramework.Controls.MetroTrackBar
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+End Class

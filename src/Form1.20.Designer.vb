@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Champ_4 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents Champ_3 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX51 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX50 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Champ_2 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX49 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Champ_1 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX48 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Champ_Slot As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX53 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Vacant_btn As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents List_3 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents TitleSave_btn As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Custom_Title_btn As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents List_4 As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents TabControl5 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel5 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem2 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel29 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem11 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel24 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem8 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents E1 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W1 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX57 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents E4 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents E3 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents LabelX56 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX55 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents E2 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX54 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX47 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX71 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX70 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX69 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX68 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX67 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX66 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX65 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX64 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX63 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX62 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX61 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX60 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX59 As DevComponents.DotNetBar.LabelX
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelX58 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX77 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX76 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX75 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX74 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX73 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX72 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents W15 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W14 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W13 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W12 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W11 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W10 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W9 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W8 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W7 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W6 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W5 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W4 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W3 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents W2 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents R1 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents Weapons_4 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents Weapons_3 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents Weapons_2 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents Weapon_1 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents R2 As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents TabItem14 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabItem5 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel4 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabControl3 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel16 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem15 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel18 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem16 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel19 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem17 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel20 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem18 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel21 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem19 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel22 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem20 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel23 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem21 As DevComponents.DotNetBar.TabItem
+End Class
