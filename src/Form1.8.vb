@@ -295,5 +295,23 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' One entry for each Stables_Offsets member, Exhibition Slot 1 to 70 then Universe Slot 1 to
+    ''' 70, named after the member with spaces for underscores.
+    ''' </summary>
+    Sub Stables()
+        Dim i As Integer = 0
+        For Each slot As Stables_Offsets In [Enum].GetValues(GetType(Stables_Offsets))
+            Get_Stables2(i) = New Stable_List(slot.ToString.Replace("_", " "), slot)
+            i += 1
+        Next
+    End Sub
+
+    Private Sub LoadStables()
+        For i As Integer = 0 To Get_Stables2.Length - 1
+            List_2.Items.Add(Get_Stables2(i))
+        Next
+    End Sub
+
 
 End Class
