@@ -401,8 +401,8 @@ Partial Public Class Form1
             H_F_Turn.SelectedIndex = SelectedWrestler.Wrestler.FaceHeel
             Brand.SelectedIndex = SelectedWrestler.Wrestler.Brand
             U_Brand.SelectedIndex = SelectedWrestler.Wrestler.BrandU
-            Playable.SelectedIndex = SelectedWrestler.Wrestler.Unlocked1
-            U_Toggle.SelectedIndex = SelectedWrestler.Wrestler.Unlocked2
+            Playable.SelectedIndex = SelectedWrestler.Wrestler.Unlocked2
+            U_Toggle.SelectedIndex = SelectedWrestler.Wrestler.Unlocked1
 
             Stat_1.Value = SelectedWrestler.Wrestler.Stats1
             Stat_2.Value = SelectedWrestler.Wrestler.Stats2

@@ -33,8 +33,7 @@ Partial Public Class Form1
             Height_1.Value = CInt(superstars.Wrestler.Height)
             H_F_Turn.SelectedIndex = CInt(superstars.Wrestler.FaceHeel)
             Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
-            ' Brand and U_Brand both read the same Brand field.
-            U_Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
+            U_Brand.SelectedIndex = CInt(superstars.Wrestler.BrandU)
             U_Toggle.SelectedIndex = CInt(superstars.Wrestler.Unlocked1)
             Playable.SelectedIndex = CInt(superstars.Wrestler.Unlocked2)
 
@@ -152,7 +151,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub IDs_6_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub IDs_6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_6.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Dim superstars = DirectCast(List_1.SelectedItem, WList)
             Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_6.Text.Replace(" ", "_")), IDs)
@@ -160,7 +159,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub IDs_7_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub IDs_7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_7.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Dim superstars = DirectCast(List_1.SelectedItem, WList)
             Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_7.Text.Replace(" ", "_")), IDs)
@@ -168,7 +167,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub IDs_8_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub IDs_8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_8.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Dim superstars = DirectCast(List_1.SelectedItem, WList)
             Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_8.Text.Replace(" ", "_")), IDs)
@@ -176,7 +175,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub IDs_9_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub IDs_9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_9.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Dim superstars = DirectCast(List_1.SelectedItem, WList)
             Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_9.Text.Replace(" ", "_")), IDs)
@@ -184,7 +183,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub IDs_10_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub IDs_10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_10.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Dim superstars = DirectCast(List_1.SelectedItem, WList)
             Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_10.Text.Replace(" ", "_")), IDs)
@@ -364,7 +363,7 @@ Partial Public Class Form1
             Height_1.Value = CInt(superstars.Wrestler.Height)
             H_F_Turn.SelectedIndex = CInt(superstars.Wrestler.FaceHeel)
             Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
-            U_Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
+            U_Brand.SelectedIndex = CInt(superstars.Wrestler.BrandU)
             U_Toggle.SelectedIndex = CInt(superstars.Wrestler.Unlocked1)
             Playable.SelectedIndex = CInt(superstars.Wrestler.Unlocked2)
 

@@ -169,7 +169,7 @@ Partial Public Class Form1
         Get_Titles2(1) = New Title_List("Attitude Era Championship 15", 1236902)
         Get_Titles2(2) = New Title_List("Attitude Era IC Championship 15", 1237574)
         Get_Titles2(3) = New Title_List("Attitude Era Womens Championship 15", 1238246)
-        Get_Titles2(4) = New Title_List("Cruiserweight Championship 15", 1236230)
+        Get_Titles2(4) = New Title_List("Cruiserweight Championship 15", 1238918)
         Get_Titles2(5) = New Title_List("European Bulldog Championship 15", 1239590)
         Get_Titles2(6) = New Title_List("European Championship 15", 1240262)
         Get_Titles2(7) = New Title_List("Hart Trophy Championship 15", 1240934)

@@ -226,7 +226,7 @@ Partial Public Class Form1
     ''' The editing panels start disabled and TabItem7 hidden, so no value can be changed before the
     ''' controls are filled.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TabControl4.Enabled = False
         TabControl2.Enabled = False
         GroupPanel1.Enabled = False
@@ -461,11 +461,13 @@ Partial Public Class Form1
             ' ReadStables uses.
             B1.Position = (Stable_Offset + 108 - 32)
             B1.WriteString(Stables.S_Name, StringType.UTF16, 27)
+            B1.Position = (Stable_Offset - 32)
             B1.WriteUInt16(Stables.Slot_1)
             B1.WriteUInt16(Stables.Slot_2)
             B1.WriteUInt16(Stables.Slot_3)
             B1.WriteUInt16(Stables.Slot_4)
-            B1.Position = (-17)
+            B1.WriteUInt16(Stables.Slot_5)
+            B1.Position = (Stable_Offset + 15 - 32)
             B1.WriteUInt8(Stables.Slot_Number)
             Return True
         Catch ex As Exception
