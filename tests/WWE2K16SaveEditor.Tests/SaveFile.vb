@@ -60,3 +60,41 @@ Public Module SaveFile
         Return New WWE2K16(package.Extract(0)).Block1
     End Function
 End Module
+
+''' <summary>Where the program keeps a person's fields: offset - 32 plus the field's place.</summary>
+Public Module Person
+    Public Const Kalisto As Integer = 21444
+    Public Const Rowan As Integer = 21232
+
+    Public Sub Put(ByVal block1 As Byte(), ByVal offset As Integer, ByVal place As Integer, ByVal value As Byte)
+        block1(offset - 32 + place) = value
+    End Sub
+
+    Public Sub Put16(ByVal block1 As Byte(), ByVal offset As Integer, ByVal place As Integer, ByVal value As UShort)
+        block1(offset - 32 + place) = CByte(value >> 8)
+        block1(offset - 32 + place + 1) = CByte(value And &HFF)
+    End Sub
+
+    Public Function Get16(ByVal block1 As Byte(), ByVal offset As Integer, ByVal place As Integer) As Integer
+        Return block1(offset - 32 + place) * 256 + block1(offset - 32 + place + 1)
+    End Function
+
+    ''' <summary>A save whose KALISTO record holds values every editor shows.</summary>
+    Public Function Sample() As Byte()
+        Dim block1(SaveFile.Block1Size - 1) As Byte
+        Put16(block1, Kalisto, 10, Form1.Names.Batista)
+        Put16(block1, Kalisto, 22, 180)
+        Put(block1, Kalisto, 26, 2)
+        Put(block1, Kalisto, 27, 1)
+        Put(block1, Kalisto, 113, 1)
+        Put(block1, Kalisto, 109, 3)
+        Put(block1, Kalisto, 111, 2)
+        Put(block1, Kalisto, 20, 3)
+        Put(block1, Kalisto, 21, 1)
+        Put(block1, Kalisto, 36, 61)
+        Put(block1, Kalisto, 55, 99)
+        Put(block1, Kalisto, 56, 4)
+        Put16(block1, Kalisto, 64, 2)
+        Return block1
+    End Function
+End Module
