@@ -1,5 +1,7 @@
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's steps on a UI thread of its own, opens the main window, and answers the Load
 ''' Game file dialog with a path as a user would: the name typed into the dialog, then Open.
