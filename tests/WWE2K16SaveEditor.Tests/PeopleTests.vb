@@ -167,4 +167,53 @@ Public Class PeopleTests
                    window.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SaveGameWritesEachFieldWhereItIsRead()
+        Dim original As Byte() = Person.Sample()
+        Dim file As String = SaveFile.WritePackage(original)
+        Ui.Run(Sub()
+                   Dim window As Form1 = Ui.OpenWindow()
+                   Ui.LoadGame(window, file)
+                   With Pick(window.List_1, "KALISTO").Wrestler
+                       .NameC = &H108 : .Name = &H10A : .NameE = &H10E : .Height = &H116
+                       .Unlocked2 = 20 : .Unlocked1 = 21 : .Weight1 = 26 : .Gender1 = 27
+                       .Stats1 = 36 : .Stats2 = 37 : .Stats3 = 38 : .Stats4 = 39 : .Stats5 = 40 : .Stats6 = 41 : .Stats7 = 42
+                       .Stats8 = 43 : .Stats9 = 44 : .Stats10 = 45 : .Stats11 = 46 : .Stats12 = 47 : .Stats13 = 48 : .Stats14 = 49
+                       .Stats15 = 52 : .Stats16 = 53 : .Stats17 = 54 : .Stats18 = 55
+                       .A1 = 56 : .A2 = 57 : .A3 = 58 : .A4 = 59 : .A5 = 60 : .A6 = 61 : .A7 = 62 : .A8 = 63
+                       .ID1 = &H140 : .ID2 = &H142 : .ID3 = &H144 : .ID4 = &H146 : .ID5 = &H148
+                       .ID6 = &H14A : .ID7 = &H14C : .ID8 = &H14E : .ID9 = &H150 : .ID10 = &H152
+                       .Brand = 109 : .BrandU = 111 : .FaceHeel = 113
+                   End With
+                   Ui.ClickShellItem(window, "Save_btn")
+                   window.Close()
+               End Sub)
+        ' Each field holds its own place in the record, so the saved record reads 8, 10, 14, ...
+        Dim expected As Byte() = CType(original.Clone(), Byte())
+        For Each place As Integer In {8, 10, 14, 22, 64, 66, 68, 70, 72, 74, 76, 78, 80, 82}
+            Person.Put16(expected, Person.Kalisto, place, CUShort(&H100 + place))
+        Next
+        For Each place As Integer In {20, 21, 26, 27, 52, 53, 54, 55, 109, 111, 113}.Concat(Enumerable.Range(36, 14)).Concat(Enumerable.Range(56, 8))
+            Person.Put(expected, Person.Kalisto, place, CByte(place))
+        Next
+        Assert.Equal(expected, SaveFile.ReadBlock1(file))
+    End Sub
+
+    <Fact>
+    Public Sub IdHandlersParseNamesWithSpacesAndBareDigits()
+        Dim file As String = SaveFile.WritePackage(Person.Sample())
+        Ui.Run(Sub()
+                   Dim window As Form1 = Ui.OpenWindow()
+                   Ui.LoadGame(window, file)
+                   Dim kalisto As WList = Pick(window.List_1, "KALISTO")
+                   window.IDs_1.SelectedItem = "Stephanie McMahon Black Suit"
+                   Assert.Equal(CUShort(Form1.IDs.Stephanie_McMahon_Black_Suit), kalisto.Wrestler.ID1)
+                   window.IDs_1.Items.Add("4095")
+                   window.IDs_1.SelectedItem = "4095"
+                   Assert.Equal(4095, kalisto.Wrestler.ID1)
+                   Assert.Throws(Of ArgumentException)(Sub() window.IDs_1.SelectedItem = "Empty ")
+                   window.Close()
+               End Sub)
+    End Sub
 End Class
