@@ -108,6 +108,16 @@ Namespace Global.DevComponents.DotNetBar.Controls
                 Checked = value
             End Set
         End Property
+
+        ''' <summary>Draws the switch: its on or off colour, its border and ON or OFF.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            Dim back As Color = If(Checked, OnBackColor, OffBackColor)
+            Using brush As New SolidBrush(If(back.IsEmpty, SystemColors.Control, back))
+                e.Graphics.FillRectangle(brush, ClientRectangle)
+            End Using
+            ControlPaint.DrawBorder(e.Graphics, ClientRectangle, If(SwitchBorderColor.IsEmpty, Color.Gray, SwitchBorderColor), ButtonBorderStyle.Solid)
+            TextRenderer.DrawText(e.Graphics, If(Checked, "ON", "OFF"), Font, ClientRectangle, ForeColor)
+        End Sub
     End Class
 
     Public Class TextBoxX

@@ -21,21 +21,18 @@ Public Class StableTitleTests
     Public Sub StablesListShowsAndStableSaveWritesBackWhatWasRead()
         Dim original As Byte() = Sample()
         Dim file As String = SaveFile.WritePackage(original)
-        Ui.Run(Sub()
-                   Dim window As Form1 = Ui.OpenWindow()
-                   Ui.LoadGame(window, file)
-                   window.Stables_btn.PerformClick()
-                   Assert.Equal("Stables [140]", window.GroupPanel11.Text)
-                   Assert.Equal("Exhibition Slot 1", window.List_2.Text)
-                   Assert.Equal("Universe Slot 70", window.List_2.Items(139).ToString())
-                   Assert.Equal("The Shield", window.Team_Name.Text)
-                   Assert.Equal({"Dean Ambrose", "Roman Reigns", "Seth Rollins", "Empty", "Slot 5"},
-                                {window.Member_1.Text, window.Member_2.Text, window.Member_3.Text, window.Member_4.Text, window.Member_5.Text})
-                   Assert.Equal(2, window.M_Number.SelectedIndex)
-                   window.TabControl4.SelectedTabIndex = 3
-                   window.TagSave_btn.PerformClick()
-                   window.Close()
-               End Sub)
+        Ui.Loaded(file, Sub(window)
+            window.Stables_btn.PerformClick()
+            Assert.Equal("Stables [140]", window.GroupPanel11.Text)
+            Assert.Equal("Exhibition Slot 1", window.List_2.Text)
+            Assert.Equal("Universe Slot 70", window.List_2.Items(139).ToString())
+            Assert.Equal("The Shield", window.Team_Name.Text)
+            Assert.Equal({"Dean Ambrose", "Roman Reigns", "Seth Rollins", "Empty", "Slot 5"},
+                         {window.Member_1.Text, window.Member_2.Text, window.Member_3.Text, window.Member_4.Text, window.Member_5.Text})
+            Assert.Equal(2, window.M_Number.SelectedIndex)
+            window.TabControl4.SelectedTabIndex = 3
+            window.TagSave_btn.PerformClick()
+        End Sub)
         Assert.Equal(original, SaveFile.ReadBlock1(file))
     End Sub
 
@@ -43,19 +40,16 @@ Public Class StableTitleTests
     Public Sub StableSaveWritesEachFieldWhereItIsRead()
         Dim original As Byte() = Sample()
         Dim file As String = SaveFile.WritePackage(original)
-        Ui.Run(Sub()
-                   Dim window As Form1 = Ui.OpenWindow()
-                   Ui.LoadGame(window, file)
-                   window.Stables_btn.PerformClick()
-                   With CType(window.List_2.SelectedItem, Stable_List).Stab
-                       .S_Name = "Nexus"
-                       .Slot_1 = &H101 : .Slot_2 = &H202 : .Slot_3 = &H303 : .Slot_4 = &H404 : .Slot_5 = &H505
-                       .Slot_Number = 6
-                   End With
-                   window.TabControl4.SelectedTabIndex = 3
-                   window.TagSave_btn.PerformClick()
-                   window.Close()
-               End Sub)
+        Ui.Loaded(file, Sub(window)
+            window.Stables_btn.PerformClick()
+            With CType(window.List_2.SelectedItem, Stable_List).Stab
+                .S_Name = "Nexus"
+                .Slot_1 = &H101 : .Slot_2 = &H202 : .Slot_3 = &H303 : .Slot_4 = &H404 : .Slot_5 = &H505
+                .Slot_Number = 6
+            End With
+            window.TabControl4.SelectedTabIndex = 3
+            window.TagSave_btn.PerformClick()
+        End Sub)
         Dim expected As Byte() = CType(original.Clone(), Byte())
         Array.Clear(expected, Shield - 32 + 108, 54)
         Text.Encoding.BigEndianUnicode.GetBytes("Nexus").CopyTo(expected, Shield - 32 + 108)
@@ -70,30 +64,27 @@ Public Class StableTitleTests
     Public Sub TitlesShowHoldersAndTitleSaveWritesEachFieldWhereItIsRead()
         Dim original As Byte() = Sample()
         Dim file As String = SaveFile.WritePackage(original)
-        Ui.Run(Sub()
-                   Dim window As Form1 = Ui.OpenWindow()
-                   Ui.LoadGame(window, file)
-                   window.Custom_Title_btn.RaiseClick()
-                   Assert.Equal(40, window.List_3.Items.Count)
-                   Assert.Equal("Custom Titles", window.GroupPanel11.Text)
-                   window.Titles_btn.PerformClick()
-                   Assert.Equal("Titles [49]", window.GroupPanel11.Text)
-                   window.List_3.SelectedIndex = 4
-                   Assert.Equal("Randy Orton", window.Champ_1.Text)
-                   Assert.Equal("Vacant", window.Champ_4.Text)
-                   Assert.Equal(2, window.Champ_Type.SelectedIndex)
-                   Assert.Equal(5, window.Champ_Slot.SelectedIndex)
-                   window.List_3.SelectedIndex = 0
-                   window.TabControl4.SelectedTabIndex = 4
-                   window.Vacant_btn.PerformClick()
-                   Assert.Equal("Vacant", window.Champ_4.Text)
-                   With CType(window.List_3.Items(4), Title_List).TitleStats
-                       .Champion_1 = &H101 : .Champion_2 = &H202 : .Champion_3 = &H303 : .Champion_4 = &H404
-                       .Champion_Type = 7 : .Slot1 = 8
-                   End With
-                   window.TitleSave_btn.PerformClick()
-                   window.Close()
-               End Sub)
+        Ui.Loaded(file, Sub(window)
+            window.Custom_Title_btn.RaiseClick()
+            Assert.Equal(40, window.List_3.Items.Count)
+            Assert.Equal("Custom Titles", window.GroupPanel11.Text)
+            window.Titles_btn.PerformClick()
+            Assert.Equal("Titles [49]", window.GroupPanel11.Text)
+            window.List_3.SelectedIndex = 4
+            Assert.Equal("Randy Orton", window.Champ_1.Text)
+            Assert.Equal("Vacant", window.Champ_4.Text)
+            Assert.Equal(2, window.Champ_Type.SelectedIndex)
+            Assert.Equal(5, window.Champ_Slot.SelectedIndex)
+            window.List_3.SelectedIndex = 0
+            window.TabControl4.SelectedTabIndex = 4
+            window.Vacant_btn.PerformClick()
+            Assert.Equal("Vacant", window.Champ_4.Text)
+            With CType(window.List_3.Items(4), Title_List).TitleStats
+                .Champion_1 = &H101 : .Champion_2 = &H202 : .Champion_3 = &H303 : .Champion_4 = &H404
+                .Champion_Type = 7 : .Slot1 = 8
+            End With
+            window.TitleSave_btn.PerformClick()
+        End Sub)
         Dim expected As Byte() = CType(original.Clone(), Byte())
         For i As Integer = 0 To 3
             Person.Put16(expected, Cruiserweight, 4 * i, CUShort((i + 1) * &H101))

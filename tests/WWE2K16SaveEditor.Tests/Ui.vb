@@ -29,6 +29,16 @@ Public Module Ui
         Return window
     End Function
 
+    ''' <summary>Opens the window, loads the package through Load Game, runs the steps, closes.</summary>
+    Public Sub Loaded(ByVal file As String, ByVal steps As Action(Of Form1))
+        Run(Sub()
+                Dim window As Form1 = OpenWindow()
+                LoadGame(window, file)
+                steps(window)
+                window.Close()
+            End Sub)
+    End Sub
+
     Private Function FindAll(Of T As Control)(ByVal root As Control) As List(Of T)
         Dim found As New List(Of T)
         For Each child As Control In root.Controls
