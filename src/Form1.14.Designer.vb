@@ -87,6 +87,16 @@ Partial Class Form1
         Me.TabControl3.BackColor = System.Drawing.Color.Black
         Me.TabControl3.CanReorderTabs = True
         Me.TabControl3.Controls.Add(Me.TabControlPanel14)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel13)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel16)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel18)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel19)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel20)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel21)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel22)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel23)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel25)
+        Me.TabControl3.Controls.Add(Me.TabControlPanel28)
         Me.TabControl3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl3.Enabled = False
         Me.TabControl3.ForeColor = System.Drawing.Color.White
@@ -98,6 +108,17 @@ Partial Class Form1
         Me.TabControl3.Style = DevComponents.DotNetBar.eTabStripStyle.Metro
         Me.TabControl3.TabIndex = 0
         Me.TabControl3.TabLayoutType = DevComponents.DotNetBar.eTabLayoutType.FixedWithNavigationBox
+        Me.TabControl3.Tabs.Add(Me.TabItem13)
+        Me.TabControl3.Tabs.Add(Me.TabItem14)
+        Me.TabControl3.Tabs.Add(Me.TabItem15)
+        Me.TabControl3.Tabs.Add(Me.TabItem16)
+        Me.TabControl3.Tabs.Add(Me.TabItem17)
+        Me.TabControl3.Tabs.Add(Me.TabItem18)
+        Me.TabControl3.Tabs.Add(Me.TabItem19)
+        Me.TabControl3.Tabs.Add(Me.TabItem20)
+        Me.TabControl3.Tabs.Add(Me.TabItem21)
+        Me.TabControl3.Tabs.Add(Me.TabItem23)
+        Me.TabControl3.Tabs.Add(Me.TabItem24)
         '
         'TabControlPanel16
         '
