@@ -10,7 +10,7 @@ Partial Public Class Form1
 #Region "   Main Save"
     ''' <summary>
     ''' Fills the editor controls from the entry picked in Import_List and shows it as the import
-    ''' source. Setting these controls can raise their own change handlers (IDs_1 to IDs_5,
+    ''' source. Setting these controls can raise their own change handlers (IDs_1 to IDs_10,
     ''' Playable, U_Toggle). Those handlers write into the wrestler selected in List_1, not into
     ''' this source entry.
     ''' </summary>
