@@ -100,14 +100,6 @@ Namespace Global.DevComponents.DotNetBar.Controls
         Public Property OnBackColor As Color
         Public Property SwitchBackColor As Color
         Public Property SwitchBorderColor As Color
-        Public Property Value As Boolean
-            Get
-                Return Checked
-            End Get
-            Set(ByVal value As Boolean)
-                Checked = value
-            End Set
-        End Property
 
         ''' <summary>Draws the switch: its on or off colour, its border and ON or OFF.</summary>
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)

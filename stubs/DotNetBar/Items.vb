@@ -11,7 +11,6 @@ Namespace Global.DevComponents.DotNetBar
         Public Property Visible As Boolean = True
         Public Property GlobalItem As Boolean
         Public Property Symbol As String
-        Public ReadOnly Property SubItems As New SubItemsCollection
         Public Event Click As EventHandler
 
         Public Sub RaiseClick()

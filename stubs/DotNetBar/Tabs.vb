@@ -73,12 +73,6 @@ Namespace Global.DevComponents.DotNetBar
             End Set
         End Property
 
-        Public ReadOnly Property SelectedTab As TabItem
-            Get
-                Return If(selected_ >= 0 AndAlso selected_ < Tabs.Count, Tabs(selected_), Nothing)
-            End Get
-        End Property
-
         ''' <summary>Lays out one button a visible tab, then shows the chosen tab.</summary>
         Friend Sub RefreshTabs()
             strip_.Controls.Clear()
