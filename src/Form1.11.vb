@@ -232,6 +232,11 @@ Partial Public Class Form1
                 SaveCharacter(Npc.Offset, Npc.Wrestler)
             Next
 
+            ' Caws2 fills entries 0 to 99 only, the ones LoadCaws2 lists.
+            For x As Integer = 0 To 99
+                SaveCharacter(Get_Caws2(x).Offset, Get_Caws2(x).Wrestler)
+            Next
+
             If OFD.FileName = Nothing Then Exit Sub
 
             SR.Replace(WWE.Save, SR.EmbeddedFiles(0).Name)
@@ -277,6 +282,59 @@ Partial Public Class Form1
             M_Number.SelectedIndex = CInt(stables.Stab.Slot_Number)
         End If
     End Sub
+
+    ''' <summary>
+    ''' The stable fields write back into the stable selected in List_2, the reverse of what
+    ''' List_2_SelectedIndexChanged reads. Members parse as the ID handlers do.
+    ''' </summary>
+    Private Sub Team_Name_TextChanged(sender As Object, e As EventArgs) Handles Team_Name.TextChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.S_Name = Team_Name.Text
+        End If
+    End Sub
+
+    Private Sub Member_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_1.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_1 = CType([Enum].Parse(GetType(IDs), Member_1.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Member_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_2.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_2 = CType([Enum].Parse(GetType(IDs), Member_2.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Member_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_3.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_3 = CType([Enum].Parse(GetType(IDs), Member_3.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Member_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_4.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_4 = CType([Enum].Parse(GetType(IDs), Member_4.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Member_5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_5.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_5 = CType([Enum].Parse(GetType(IDs), Member_5.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub M_Number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles M_Number.SelectedIndexChanged
+        If List_2.SelectedIndex <> -1 Then
+            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
+            stables.Stab.Slot_Number = M_Number.SelectedIndex
+        End If
+    End Sub
 #End Region
 
 #Region "   Titles"
@@ -317,6 +375,10 @@ Partial Public Class Form1
                 WriteTitles(Title.Offset, Title.TitleStats)
             Next
 
+            For Each Title As Title_List In Get_CTitles2
+                WriteTitles(Title.Offset, Title.TitleStats)
+            Next
+
             If OFD.FileName = Nothing Then Exit Sub
 
             SR.Replace(WWE.Save, SR.EmbeddedFiles(0).Name)
@@ -339,6 +401,52 @@ Partial Public Class Form1
             ' Champion_Type and Slot1 are stored as list positions in their combos.
             Champ_Type.SelectedIndex = CInt(Champ.TitleStats.Champion_Type)
             Champ_Slot.SelectedIndex = CInt(Champ.TitleStats.Slot1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The holder fields write back into the title selected in List_3, the reverse of what
+    ''' List_3_SelectedIndexChanged reads.
+    ''' </summary>
+    Private Sub Champ_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_1.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Champion_1 = CType([Enum].Parse(GetType(IDs), Champ_1.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Champ_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_2.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Champion_2 = CType([Enum].Parse(GetType(IDs), Champ_2.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Champ_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_3.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Champion_3 = CType([Enum].Parse(GetType(IDs), Champ_3.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Champ_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_4.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Champion_4 = CType([Enum].Parse(GetType(IDs), Champ_4.Text.Replace(" ", "_")), IDs)
+        End If
+    End Sub
+
+    Private Sub Champ_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_Type.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Champion_Type = Champ_Type.SelectedIndex
+        End If
+    End Sub
+
+    Private Sub Champ_Slot_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_Slot.SelectedIndexChanged
+        If List_3.SelectedIndex <> -1 Then
+            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Champ.TitleStats.Slot1 = Champ_Slot.SelectedIndex
         End If
     End Sub
 #End Region

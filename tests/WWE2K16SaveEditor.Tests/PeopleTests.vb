@@ -145,6 +145,24 @@ Public Class PeopleTests
     End Sub
 
     <Fact>
+    Public Sub SaveGameWritesCawEdits()
+        Const Adr As Integer = 389236
+        Dim original As Byte() = Person.Sample()
+        Dim file As String = SaveFile.WritePackage(original)
+        Ui.Loaded(file, Sub(window)
+            window.Caws_btn.PerformClick()
+            Pick(window.List_1, "ADR")
+            window.Max_255.PerformClick()
+            Ui.ClickShellItem(window, "Save_btn")
+        End Sub)
+        Dim expected As Byte() = CType(original.Clone(), Byte())
+        For Each place As Integer In Enumerable.Range(36, 14).Concat(Enumerable.Range(52, 4))
+            Person.Put(expected, Adr, place, 255)
+        Next
+        Assert.Equal(expected, SaveFile.ReadBlock1(file))
+    End Sub
+
+    <Fact>
     Public Sub SaveGameWritesEachFieldWhereItIsRead()
         Dim original As Byte() = Person.Sample()
         Dim file As String = SaveFile.WritePackage(original)

@@ -2,6 +2,7 @@
 Public Class StableTitleTests
     Private Const Shield As Integer = 108152
     Private Const Cruiserweight As Integer = 1238918
+    Private Const CustomBelt As Integer = 1273190
 
     Private Shared Function Sample() As Byte()
         Dim block1 As Byte() = Person.Sample()
@@ -11,7 +12,7 @@ Public Class StableTitleTests
         Next
         Person.Put(block1, Shield, 15, 2)
         Person.Put16(block1, Cruiserweight, 0, 161)
-        Person.Put16(block1, Cruiserweight, 12, 1024)
+        Person.Put16(block1, Cruiserweight, 12, CUShort(Form1.IDs.Triple_H))
         Person.Put(block1, Cruiserweight, 18, 2)
         Person.Put(block1, Cruiserweight, 29, 5)
         Return block1
@@ -37,60 +38,56 @@ Public Class StableTitleTests
     End Sub
 
     <Fact>
-    Public Sub StableSaveWritesEachFieldWhereItIsRead()
+    Public Sub StableFieldsReachTheSelectedStableAndStableSaveWritesThem()
         Dim original As Byte() = Sample()
         Dim file As String = SaveFile.WritePackage(original)
         Ui.Loaded(file, Sub(window)
             window.Stables_btn.PerformClick()
-            With CType(window.List_2.SelectedItem, Stable_List).Stab
-                .S_Name = "Nexus"
-                .Slot_1 = &H101 : .Slot_2 = &H202 : .Slot_3 = &H303 : .Slot_4 = &H404 : .Slot_5 = &H505
-                .Slot_Number = 6
-            End With
+            window.Team_Name.Text = "Nexus"
+            window.Member_2.SelectedItem = "The Rock"
+            window.M_Number.SelectedIndex = 4
             window.TabControl4.SelectedTabIndex = 3
             window.TagSave_btn.PerformClick()
         End Sub)
         Dim expected As Byte() = CType(original.Clone(), Byte())
         Array.Clear(expected, Shield - 32 + 108, 54)
         Text.Encoding.BigEndianUnicode.GetBytes("Nexus").CopyTo(expected, Shield - 32 + 108)
-        For i As Integer = 0 To 4
-            Person.Put16(expected, Shield, 2 * i, CUShort((i + 1) * &H101))
-        Next
-        Person.Put(expected, Shield, 15, 6)
+        Person.Put16(expected, Shield, 2, CUShort(Form1.IDs.The_Rock))
+        Person.Put(expected, Shield, 15, 4)
         Assert.Equal(expected, SaveFile.ReadBlock1(file))
     End Sub
 
     <Fact>
-    Public Sub TitlesShowHoldersAndTitleSaveWritesEachFieldWhereItIsRead()
+    Public Sub TitlesShowHoldersAndTitleSaveWritesTitleAndCustomTitleEdits()
         Dim original As Byte() = Sample()
+        Person.Put16(original, CustomBelt, 12, CUShort(Form1.IDs.The_Rock))
         Dim file As String = SaveFile.WritePackage(original)
         Ui.Loaded(file, Sub(window)
-            window.Custom_Title_btn.RaiseClick()
-            Assert.Equal(40, window.List_3.Items.Count)
-            Assert.Equal("Custom Titles", window.GroupPanel11.Text)
             window.Titles_btn.PerformClick()
             Assert.Equal("Titles [49]", window.GroupPanel11.Text)
             window.List_3.SelectedIndex = 4
             Assert.Equal("Randy Orton", window.Champ_1.Text)
-            Assert.Equal("Vacant", window.Champ_4.Text)
+            Assert.Equal("Triple H", window.Champ_4.Text)
             Assert.Equal(2, window.Champ_Type.SelectedIndex)
             Assert.Equal(5, window.Champ_Slot.SelectedIndex)
-            window.List_3.SelectedIndex = 0
             window.TabControl4.SelectedTabIndex = 4
             window.Vacant_btn.PerformClick()
             Assert.Equal("Vacant", window.Champ_4.Text)
-            With CType(window.List_3.Items(4), Title_List).TitleStats
-                .Champion_1 = &H101 : .Champion_2 = &H202 : .Champion_3 = &H303 : .Champion_4 = &H404
-                .Champion_Type = 7 : .Slot1 = 8
-            End With
+            window.Champ_Type.SelectedIndex = 7
+            window.Champ_Slot.SelectedIndex = 8
+
+            window.Custom_Title_btn.RaiseClick()
+            Assert.Equal(40, window.List_3.Items.Count)
+            Assert.Equal("Custom Titles", window.GroupPanel11.Text)
+            Assert.Equal("The Rock", window.Champ_4.Text)
+            window.Vacant_btn.PerformClick()
             window.TitleSave_btn.PerformClick()
         End Sub)
         Dim expected As Byte() = CType(original.Clone(), Byte())
-        For i As Integer = 0 To 3
-            Person.Put16(expected, Cruiserweight, 4 * i, CUShort((i + 1) * &H101))
-        Next
+        Person.Put16(expected, Cruiserweight, 12, CUShort(Form1.IDs.Vacant))
         Person.Put(expected, Cruiserweight, 18, 7)
         Person.Put(expected, Cruiserweight, 29, 8)
+        Person.Put16(expected, CustomBelt, 12, CUShort(Form1.IDs.Vacant))
         Assert.Equal(expected, SaveFile.ReadBlock1(file))
     End Sub
 End Class
