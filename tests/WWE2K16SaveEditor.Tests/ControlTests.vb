@@ -22,6 +22,23 @@ Public Class ControlTests
     End Sub
 
     <Fact>
+    Public Sub PairedListsGiveEachNameItsOwnValue()
+        Ui.Run(Sub()
+            Dim events As New IDs
+            For Each pick In {("Referee Stop (80)", "80"), ("Double Clothesline (84)", "84"), ("Reversal (90)", "90"),
+                              ("Facing Opponent While Leaning On Cage (1107)", "1107")}
+                events.IDs_List.SelectedItem = pick.Item1
+                Assert.Equal(pick.Item2, events.IDs_Values.Text)
+            Next
+            Dim names As New WC_Name
+            names.IDs_List.SelectedItem = "Brad Hawk"
+            Assert.EndsWith("bradha", names.IDs_Values.Text)
+            names.IDs_List.SelectedIndex = names.IDs_List.Items.Count - 1
+            Assert.Equal(names.IDs_List.SelectedIndex, names.IDs_Values.SelectedIndex)
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StatsMovesItsBarAndLabel()
         Ui.Run(Sub()
             Dim stat As New Stats
