@@ -1,8 +1,3 @@
-Imports DevComponents.DotNetBar
-Imports Ionic.Zip
-Imports ISOLib
-Imports System.IO.Compression
-
 Partial Public Class Form1
     Inherits Form
 

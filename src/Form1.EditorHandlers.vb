@@ -1,6 +1,3 @@
-Imports WWE_2K16_Save_Editor.Form1
-Imports DevExpress.XtraEditors
-Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,3 @@
-Imports DevComponents.DotNetBar
-Imports Ionic.Zip
-Imports DevExpress.XtraEditors
-
 Partial Public Class Form1
 
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports System.IO, System.Reflection, Microsoft.Win32, System.Text, System.ComponentModel
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

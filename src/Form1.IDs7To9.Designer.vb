@@ -1,7 +1,3 @@
-Imports System.Security.Cryptography
-Imports MetroFramework
-Imports Ionic.Zip
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,13 +1,3 @@
-Imports System.Security.Cryptography
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports DevComponents.DotNetBar.Rendering
-Imports System.IO.IsolatedStorage
-Imports MetroFramework
-Imports ISOLib.ISO9660
-Imports DevExpress.XtraEditors.Controls
-Imports Microsoft.Win32
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

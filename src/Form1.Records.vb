@@ -1,11 +1,3 @@
-Imports Ionic.Zip
-Imports DevExpress.XtraTreeList.Nodes
-Imports Isolib
-Imports Isolib.IOPackage
-Imports DevComponents.DotNetBar
-Imports DevComponents.DotNetBar.Controls
-Imports System.Runtime.InteropServices
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,3 @@
-Imports DevComponents.DotNetBar
-Imports System.Runtime.InteropServices
-Imports System
-Imports System.Drawing
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports Isolib.STFSPackage
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,11 +1,3 @@
-Imports DevComponents.DotNetBar
-Imports MetroFramework
-Imports WWE_2K16_Save_Editor.MetroFramework.Forms
-Imports DevComponents.DotNetBar.Controls
-Imports DevComponents.Editors
-Imports DevExpress.XtraEditors
-Imports MetroFramework.Controls
-Imports MetroFramework.Components
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,3 @@
-Imports DevExpress.XtraEditors
-Imports DevComponents.DotNetBar
-Imports Isolib.Enums
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Public Class IDs00
 
     Private Sub IDs_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_List.SelectedIndexChanged
