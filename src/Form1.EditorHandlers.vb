@@ -383,7 +383,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonX3_Click(sender As System.Object, e As System.EventArgs) Handles Import_btn.Click
+    Private Sub Import_btn_Click(sender As System.Object, e As System.EventArgs) Handles Import_btn.Click
         If Not List_1.SelectedIndex = -1 Then
             Dim SelectedWrestler As WList = List_1.SelectedItem
             Name_List.Text = CType(SelectedWrestler.Wrestler.Name, Names).ToString.Replace("None", String.Empty)

@@ -447,20 +447,20 @@ Partial Public Class Form1
 
     End Function
 
-    Shared Function WriteStables(ByVal Stable_Offset As Long, Stables As Stable_L) As Boolean
+    Shared Function WriteStables(ByVal Stable_Offset As Long, Stable As Stable_L) As Boolean
         Try
             ' The name is written with the same position, encoding and length argument that
             ' ReadStables uses.
             B1.Position = (Stable_Offset + 108 - 32)
-            B1.WriteString(Stables.S_Name, StringType.UTF16, 27)
+            B1.WriteString(Stable.S_Name, StringType.UTF16, 27)
             B1.Position = (Stable_Offset - 32)
-            B1.WriteUInt16(Stables.Slot_1)
-            B1.WriteUInt16(Stables.Slot_2)
-            B1.WriteUInt16(Stables.Slot_3)
-            B1.WriteUInt16(Stables.Slot_4)
-            B1.WriteUInt16(Stables.Slot_5)
+            B1.WriteUInt16(Stable.Slot_1)
+            B1.WriteUInt16(Stable.Slot_2)
+            B1.WriteUInt16(Stable.Slot_3)
+            B1.WriteUInt16(Stable.Slot_4)
+            B1.WriteUInt16(Stable.Slot_5)
             B1.Position = (Stable_Offset + 15 - 32)
-            B1.WriteUInt8(Stables.Slot_Number)
+            B1.WriteUInt8(Stable.Slot_Number)
             Return True
         Catch ex As Exception
 
@@ -477,10 +477,10 @@ Partial Public Class Form1
     Private Sub Stat_1_ValueChanged(sender As Object, e As EventArgs) Handles Stat_1.ValueChanged
         Stat_Val_1.Text = Stat_1.Value
         If Not (List_1.SelectedIndex = -1) Then
-            Dim Wresters As WList = List_1.SelectedItem
+            Dim SelectedWrestler As WList = List_1.SelectedItem
             ' SaveCharacter writes Stats1 as a single byte at +36, so the slider's value has to
             ' stay within 0 to 255 to be stored.
-            Wresters.Wrestler.Stats1 = Stat_1.Value
+            SelectedWrestler.Wrestler.Stats1 = Stat_1.Value
         End If
     End Sub
 

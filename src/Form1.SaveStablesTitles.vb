@@ -11,71 +11,71 @@ Partial Public Class Form1
     Private Sub Import_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Import_List.SelectedIndexChanged
         If Import_List.SelectedIndex <> -1 Then
             Import_From.Text = Import_List.SelectedItem.ToString
-            Dim superstars = DirectCast(Import_List.SelectedItem, WList)
+            Dim SelectedWrestler = DirectCast(Import_List.SelectedItem, WList)
             ' Each name field maps through its own enum: Name through Names, NameE through ENames,
             ' NameC through IDs. Underscores in the enum names are shown as spaces, and the ID
             ' handlers turn them back before parsing.
-            Name_List.Text = CType(superstars.Wrestler.Name, Names).ToString.Replace("_", " ")
-            E_Name_List.Text = CType(superstars.Wrestler.NameE, ENames).ToString.Replace("_", " ")
-            C_List.Text = CType(superstars.Wrestler.NameC, IDs).ToString.Replace("_", " ")
+            Name_List.Text = CType(SelectedWrestler.Wrestler.Name, Names).ToString.Replace("_", " ")
+            E_Name_List.Text = CType(SelectedWrestler.Wrestler.NameE, ENames).ToString.Replace("_", " ")
+            C_List.Text = CType(SelectedWrestler.Wrestler.NameC, IDs).ToString.Replace("_", " ")
 
             ' Each stored value is used directly as a list position. The combo items must keep the
             ' order of the save's encoding. A value at or beyond the item count throws instead of
             ' selecting.
-            Weight.SelectedIndex = CInt(superstars.Wrestler.Weight1)
-            Gender.SelectedIndex = CInt(superstars.Wrestler.Gender1)
-            Height_1.Value = CInt(superstars.Wrestler.Height)
-            H_F_Turn.SelectedIndex = CInt(superstars.Wrestler.FaceHeel)
-            Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
-            U_Brand.SelectedIndex = CInt(superstars.Wrestler.BrandU)
-            U_Toggle.SelectedIndex = CInt(superstars.Wrestler.Unlocked1)
-            Playable.SelectedIndex = CInt(superstars.Wrestler.Unlocked2)
+            Weight.SelectedIndex = SelectedWrestler.Wrestler.Weight1
+            Gender.SelectedIndex = SelectedWrestler.Wrestler.Gender1
+            Height_1.Value = SelectedWrestler.Wrestler.Height
+            H_F_Turn.SelectedIndex = SelectedWrestler.Wrestler.FaceHeel
+            Brand.SelectedIndex = SelectedWrestler.Wrestler.Brand
+            U_Brand.SelectedIndex = SelectedWrestler.Wrestler.BrandU
+            U_Toggle.SelectedIndex = SelectedWrestler.Wrestler.Unlocked1
+            Playable.SelectedIndex = SelectedWrestler.Wrestler.Unlocked2
 
-            Stat_1.Value = CInt(superstars.Wrestler.Stats1)
-            Stat_2.Value = CInt(superstars.Wrestler.Stats2)
-            Stat_3.Value = CInt(superstars.Wrestler.Stats3)
-            Stat_4.Value = CInt(superstars.Wrestler.Stats4)
-            Stat_5.Value = CInt(superstars.Wrestler.Stats5)
-            Stat_6.Value = CInt(superstars.Wrestler.Stats6)
-            Stat_7.Value = CInt(superstars.Wrestler.Stats7)
-            Stat_8.Value = CInt(superstars.Wrestler.Stats8)
-            Stat_9.Value = CInt(superstars.Wrestler.Stats9)
-            Stat_10.Value = CInt(superstars.Wrestler.Stats10)
-            Stat_11.Value = CInt(superstars.Wrestler.Stats11)
-            Stat_12.Value = CInt(superstars.Wrestler.Stats12)
-            Stat_13.Value = CInt(superstars.Wrestler.Stats13)
-            Stat_14.Value = CInt(superstars.Wrestler.Stats14)
-            HP_1.Value = CInt(superstars.Wrestler.Stats15)
-            HP_2.Value = CInt(superstars.Wrestler.Stats16)
-            HP_3.Value = CInt(superstars.Wrestler.Stats17)
-            HP_4.Value = CInt(superstars.Wrestler.Stats18)
+            Stat_1.Value = SelectedWrestler.Wrestler.Stats1
+            Stat_2.Value = SelectedWrestler.Wrestler.Stats2
+            Stat_3.Value = SelectedWrestler.Wrestler.Stats3
+            Stat_4.Value = SelectedWrestler.Wrestler.Stats4
+            Stat_5.Value = SelectedWrestler.Wrestler.Stats5
+            Stat_6.Value = SelectedWrestler.Wrestler.Stats6
+            Stat_7.Value = SelectedWrestler.Wrestler.Stats7
+            Stat_8.Value = SelectedWrestler.Wrestler.Stats8
+            Stat_9.Value = SelectedWrestler.Wrestler.Stats9
+            Stat_10.Value = SelectedWrestler.Wrestler.Stats10
+            Stat_11.Value = SelectedWrestler.Wrestler.Stats11
+            Stat_12.Value = SelectedWrestler.Wrestler.Stats12
+            Stat_13.Value = SelectedWrestler.Wrestler.Stats13
+            Stat_14.Value = SelectedWrestler.Wrestler.Stats14
+            HP_1.Value = SelectedWrestler.Wrestler.Stats15
+            HP_2.Value = SelectedWrestler.Wrestler.Stats16
+            HP_3.Value = SelectedWrestler.Wrestler.Stats17
+            HP_4.Value = SelectedWrestler.Wrestler.Stats18
 
-            Abilitiy_1.SelectedIndex = CInt(superstars.Wrestler.A1)
-            Abilitiy_2.SelectedIndex = CInt(superstars.Wrestler.A2)
-            Abilitiy_3.SelectedIndex = CInt(superstars.Wrestler.A3)
-            Abilitiy_4.SelectedIndex = CInt(superstars.Wrestler.A4)
-            Abilitiy_5.SelectedIndex = CInt(superstars.Wrestler.A5)
-            Abilitiy_6.SelectedIndex = CInt(superstars.Wrestler.A6)
-            Abilitiy_7.SelectedIndex = CInt(superstars.Wrestler.A7)
-            Abilitiy_8.SelectedIndex = CInt(superstars.Wrestler.A8)
+            Abilitiy_1.SelectedIndex = SelectedWrestler.Wrestler.A1
+            Abilitiy_2.SelectedIndex = SelectedWrestler.Wrestler.A2
+            Abilitiy_3.SelectedIndex = SelectedWrestler.Wrestler.A3
+            Abilitiy_4.SelectedIndex = SelectedWrestler.Wrestler.A4
+            Abilitiy_5.SelectedIndex = SelectedWrestler.Wrestler.A5
+            Abilitiy_6.SelectedIndex = SelectedWrestler.Wrestler.A6
+            Abilitiy_7.SelectedIndex = SelectedWrestler.Wrestler.A7
+            Abilitiy_8.SelectedIndex = SelectedWrestler.Wrestler.A8
 
             ' A value with no matching IDs member prints as its digits, for example 4095 shows as
             ' "4095". The handlers parse that back to the same number.
-            IDs_1.Text = CType(superstars.Wrestler.ID1, IDs).ToString.Replace("_", " ")
-            IDs_2.Text = CType(superstars.Wrestler.ID2, IDs).ToString.Replace("_", " ")
-            IDs_3.Text = CType(superstars.Wrestler.ID3, IDs).ToString.Replace("_", " ")
-            IDs_4.Text = CType(superstars.Wrestler.ID4, IDs).ToString.Replace("_", " ")
-            IDs_5.Text = CType(superstars.Wrestler.ID5, IDs).ToString.Replace("_", " ")
-            IDs_6.Text = CType(superstars.Wrestler.ID6, IDs).ToString.Replace("_", " ")
-            IDs_7.Text = CType(superstars.Wrestler.ID7, IDs).ToString.Replace("_", " ")
-            IDs_8.Text = CType(superstars.Wrestler.ID8, IDs).ToString.Replace("_", " ")
-            IDs_9.Text = CType(superstars.Wrestler.ID9, IDs).ToString.Replace("_", " ")
-            IDs_10.Text = CType(superstars.Wrestler.ID10, IDs).ToString.Replace("_", " ")
+            IDs_1.Text = CType(SelectedWrestler.Wrestler.ID1, IDs).ToString.Replace("_", " ")
+            IDs_2.Text = CType(SelectedWrestler.Wrestler.ID2, IDs).ToString.Replace("_", " ")
+            IDs_3.Text = CType(SelectedWrestler.Wrestler.ID3, IDs).ToString.Replace("_", " ")
+            IDs_4.Text = CType(SelectedWrestler.Wrestler.ID4, IDs).ToString.Replace("_", " ")
+            IDs_5.Text = CType(SelectedWrestler.Wrestler.ID5, IDs).ToString.Replace("_", " ")
+            IDs_6.Text = CType(SelectedWrestler.Wrestler.ID6, IDs).ToString.Replace("_", " ")
+            IDs_7.Text = CType(SelectedWrestler.Wrestler.ID7, IDs).ToString.Replace("_", " ")
+            IDs_8.Text = CType(SelectedWrestler.Wrestler.ID8, IDs).ToString.Replace("_", " ")
+            IDs_9.Text = CType(SelectedWrestler.Wrestler.ID9, IDs).ToString.Replace("_", " ")
+            IDs_10.Text = CType(SelectedWrestler.Wrestler.ID10, IDs).ToString.Replace("_", " ")
         End If
     End Sub
 
     ''' <summary>
-    ''' Rebuilds List_1 from all four loaders: superstars, divas, DLC and NPCs. The name panels and
+    ''' Rebuilds List_1 from all four loaders: SelectedWrestler, divas, DLC and NPCs. The name panels and
     ''' height are enabled here and the attire panel disabled.
     ''' </summary>
     Private Sub Everyone_btn_Click(sender As Object, e As EventArgs) Handles Everyone_btn.Click
@@ -107,81 +107,71 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub IDs_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_1.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_1.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID1 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID1 = CType([Enum].Parse(GetType(IDs), IDs_1.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_2.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_2.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID2 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID2 = CType([Enum].Parse(GetType(IDs), IDs_2.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_3.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_3.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID3 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID3 = CType([Enum].Parse(GetType(IDs), IDs_3.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_4.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_4.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID4 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID4 = CType([Enum].Parse(GetType(IDs), IDs_4.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_5.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_5.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID5 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID5 = CType([Enum].Parse(GetType(IDs), IDs_5.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_6.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_6.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID6 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID6 = CType([Enum].Parse(GetType(IDs), IDs_6.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_7.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_7.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID7 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID7 = CType([Enum].Parse(GetType(IDs), IDs_7.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_8.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_8.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID8 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID8 = CType([Enum].Parse(GetType(IDs), IDs_8.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_9.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_9.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID9 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID9 = CType([Enum].Parse(GetType(IDs), IDs_9.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub IDs_10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDs_10.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim Id_COL As UInt16 = CType([Enum].Parse(GetType(IDs), IDs_10.Text.Replace(" ", "_")), IDs)
-            superstars.Wrestler.ID10 = Id_COL
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.ID10 = CType([Enum].Parse(GetType(IDs), IDs_10.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
@@ -190,15 +180,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Playable_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Playable.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            superstars.Wrestler.Unlocked2 = Playable.SelectedIndex
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.Unlocked2 = Playable.SelectedIndex
         End If
     End Sub
 
     Private Sub U_Toggle_SelectedIndexChanged(sender As Object, e As EventArgs) Handles U_Toggle.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            superstars.Wrestler.Unlocked1 = U_Toggle.SelectedIndex
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            SelectedWrestler.Wrestler.Unlocked1 = U_Toggle.SelectedIndex
         End If
     End Sub
 
@@ -263,17 +253,17 @@ Partial Public Class Form1
 
     Private Sub List_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles List_2.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            Team_Name.Text = stables.Stab.S_Name
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            Team_Name.Text = SelectedStable.Stab.S_Name
 
-            Member_1.Text = CType(stables.Stab.Slot_1, IDs).ToString.Replace("_", " ")
-            Member_2.Text = CType(stables.Stab.Slot_2, IDs).ToString.Replace("_", " ")
-            Member_3.Text = CType(stables.Stab.Slot_3, IDs).ToString.Replace("_", " ")
-            Member_4.Text = CType(stables.Stab.Slot_4, IDs).ToString.Replace("_", " ")
-            Member_5.Text = CType(stables.Stab.Slot_5, IDs).ToString.Replace("_", " ")
+            Member_1.Text = CType(SelectedStable.Stab.Slot_1, IDs).ToString.Replace("_", " ")
+            Member_2.Text = CType(SelectedStable.Stab.Slot_2, IDs).ToString.Replace("_", " ")
+            Member_3.Text = CType(SelectedStable.Stab.Slot_3, IDs).ToString.Replace("_", " ")
+            Member_4.Text = CType(SelectedStable.Stab.Slot_4, IDs).ToString.Replace("_", " ")
+            Member_5.Text = CType(SelectedStable.Stab.Slot_5, IDs).ToString.Replace("_", " ")
             ' Slot_Number is used as an index into M_Number. The member count and the combo item
             ' order must match.
-            M_Number.SelectedIndex = CInt(stables.Stab.Slot_Number)
+            M_Number.SelectedIndex = SelectedStable.Stab.Slot_Number
         End If
     End Sub
 
@@ -283,50 +273,50 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Team_Name_TextChanged(sender As Object, e As EventArgs) Handles Team_Name.TextChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.S_Name = Team_Name.Text
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.S_Name = Team_Name.Text
         End If
     End Sub
 
     Private Sub Member_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_1.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_1 = CType([Enum].Parse(GetType(IDs), Member_1.Text.Replace(" ", "_")), IDs)
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_1 = CType([Enum].Parse(GetType(IDs), Member_1.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Member_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_2.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_2 = CType([Enum].Parse(GetType(IDs), Member_2.Text.Replace(" ", "_")), IDs)
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_2 = CType([Enum].Parse(GetType(IDs), Member_2.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Member_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_3.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_3 = CType([Enum].Parse(GetType(IDs), Member_3.Text.Replace(" ", "_")), IDs)
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_3 = CType([Enum].Parse(GetType(IDs), Member_3.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Member_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_4.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_4 = CType([Enum].Parse(GetType(IDs), Member_4.Text.Replace(" ", "_")), IDs)
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_4 = CType([Enum].Parse(GetType(IDs), Member_4.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Member_5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Member_5.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_5 = CType([Enum].Parse(GetType(IDs), Member_5.Text.Replace(" ", "_")), IDs)
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_5 = CType([Enum].Parse(GetType(IDs), Member_5.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub M_Number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles M_Number.SelectedIndexChanged
         If List_2.SelectedIndex <> -1 Then
-            Dim stables = DirectCast(List_2.SelectedItem, Stable_List)
-            stables.Stab.Slot_Number = M_Number.SelectedIndex
+            Dim SelectedStable = DirectCast(List_2.SelectedItem, Stable_List)
+            SelectedStable.Stab.Slot_Number = M_Number.SelectedIndex
         End If
     End Sub
 #End Region
@@ -384,17 +374,17 @@ Partial Public Class Form1
 
     Private Sub List_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles List_3.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
             ' Up to four holders are kept per title. The slots are read whether or not the title
             ' type uses them.
-            Champ_1.Text = CType(Champ.TitleStats.Champion_1, IDs).ToString.Replace("_", " ")
-            Champ_2.Text = CType(Champ.TitleStats.Champion_2, IDs).ToString.Replace("_", " ")
-            Champ_3.Text = CType(Champ.TitleStats.Champion_3, IDs).ToString.Replace("_", " ")
-            Champ_4.Text = CType(Champ.TitleStats.Champion_4, IDs).ToString.Replace("_", " ")
+            Champ_1.Text = CType(SelectedTitle.TitleStats.Champion_1, IDs).ToString.Replace("_", " ")
+            Champ_2.Text = CType(SelectedTitle.TitleStats.Champion_2, IDs).ToString.Replace("_", " ")
+            Champ_3.Text = CType(SelectedTitle.TitleStats.Champion_3, IDs).ToString.Replace("_", " ")
+            Champ_4.Text = CType(SelectedTitle.TitleStats.Champion_4, IDs).ToString.Replace("_", " ")
 
             ' Champion_Type and Slot1 are stored as list positions in their combos.
-            Champ_Type.SelectedIndex = CInt(Champ.TitleStats.Champion_Type)
-            Champ_Slot.SelectedIndex = CInt(Champ.TitleStats.Slot1)
+            Champ_Type.SelectedIndex = SelectedTitle.TitleStats.Champion_Type
+            Champ_Slot.SelectedIndex = SelectedTitle.TitleStats.Slot1
         End If
     End Sub
 
@@ -404,43 +394,43 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Champ_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_1.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Champion_1 = CType([Enum].Parse(GetType(IDs), Champ_1.Text.Replace(" ", "_")), IDs)
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Champion_1 = CType([Enum].Parse(GetType(IDs), Champ_1.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Champ_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_2.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Champion_2 = CType([Enum].Parse(GetType(IDs), Champ_2.Text.Replace(" ", "_")), IDs)
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Champion_2 = CType([Enum].Parse(GetType(IDs), Champ_2.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Champ_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_3.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Champion_3 = CType([Enum].Parse(GetType(IDs), Champ_3.Text.Replace(" ", "_")), IDs)
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Champion_3 = CType([Enum].Parse(GetType(IDs), Champ_3.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Champ_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_4.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Champion_4 = CType([Enum].Parse(GetType(IDs), Champ_4.Text.Replace(" ", "_")), IDs)
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Champion_4 = CType([Enum].Parse(GetType(IDs), Champ_4.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Champ_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_Type.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Champion_Type = Champ_Type.SelectedIndex
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Champion_Type = Champ_Type.SelectedIndex
         End If
     End Sub
 
     Private Sub Champ_Slot_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Champ_Slot.SelectedIndexChanged
         If List_3.SelectedIndex <> -1 Then
-            Dim Champ = DirectCast(List_3.SelectedItem, Title_List)
-            Champ.TitleStats.Slot1 = Champ_Slot.SelectedIndex
+            Dim SelectedTitle = DirectCast(List_3.SelectedItem, Title_List)
+            SelectedTitle.TitleStats.Slot1 = Champ_Slot.SelectedIndex
         End If
     End Sub
 #End Region
@@ -454,64 +444,63 @@ Partial Public Class Form1
     Private Sub List_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles List_1.SelectedIndexChanged
         If List_1.SelectedIndex <> -1 Then
             Import_To.Text = List_1.SelectedItem.ToString
-            Dim superstars = DirectCast(List_1.SelectedItem, WList)
-            Dim superstars2 = DirectCast(List_1.SelectedItem, WList)
-            Name_List.Text = CType(superstars.Wrestler.Name, Names).ToString.Replace("_", " ")
-            E_Name_List.Text = CType(superstars.Wrestler.NameE, ENames).ToString.Replace("_", " ")
-            C_List.Text = CType(superstars.Wrestler.NameC, IDs).ToString.Replace("_", " ")
+            Dim SelectedWrestler = DirectCast(List_1.SelectedItem, WList)
+            Name_List.Text = CType(SelectedWrestler.Wrestler.Name, Names).ToString.Replace("_", " ")
+            E_Name_List.Text = CType(SelectedWrestler.Wrestler.NameE, ENames).ToString.Replace("_", " ")
+            C_List.Text = CType(SelectedWrestler.Wrestler.NameC, IDs).ToString.Replace("_", " ")
 
-            Weight.SelectedIndex = CInt(superstars.Wrestler.Weight1)
-            Gender.SelectedIndex = CInt(superstars.Wrestler.Gender1)
-            Height_1.Value = CInt(superstars.Wrestler.Height)
-            H_F_Turn.SelectedIndex = CInt(superstars.Wrestler.FaceHeel)
-            Brand.SelectedIndex = CInt(superstars.Wrestler.Brand)
-            U_Brand.SelectedIndex = CInt(superstars.Wrestler.BrandU)
-            U_Toggle.SelectedIndex = CInt(superstars.Wrestler.Unlocked1)
-            Playable.SelectedIndex = CInt(superstars.Wrestler.Unlocked2)
+            Weight.SelectedIndex = SelectedWrestler.Wrestler.Weight1
+            Gender.SelectedIndex = SelectedWrestler.Wrestler.Gender1
+            Height_1.Value = SelectedWrestler.Wrestler.Height
+            H_F_Turn.SelectedIndex = SelectedWrestler.Wrestler.FaceHeel
+            Brand.SelectedIndex = SelectedWrestler.Wrestler.Brand
+            U_Brand.SelectedIndex = SelectedWrestler.Wrestler.BrandU
+            U_Toggle.SelectedIndex = SelectedWrestler.Wrestler.Unlocked1
+            Playable.SelectedIndex = SelectedWrestler.Wrestler.Unlocked2
 
-            Stat_1.Value = CInt(superstars.Wrestler.Stats1)
-            Stat_2.Value = CInt(superstars.Wrestler.Stats2)
-            Stat_3.Value = CInt(superstars.Wrestler.Stats3)
-            Stat_4.Value = CInt(superstars.Wrestler.Stats4)
-            Stat_5.Value = CInt(superstars.Wrestler.Stats5)
-            Stat_6.Value = CInt(superstars.Wrestler.Stats6)
-            Stat_7.Value = CInt(superstars.Wrestler.Stats7)
-            Stat_8.Value = CInt(superstars.Wrestler.Stats8)
-            Stat_9.Value = CInt(superstars.Wrestler.Stats9)
-            Stat_10.Value = CInt(superstars.Wrestler.Stats10)
-            Stat_11.Value = CInt(superstars.Wrestler.Stats11)
-            Stat_12.Value = CInt(superstars.Wrestler.Stats12)
-            Stat_13.Value = CInt(superstars.Wrestler.Stats13)
-            Stat_14.Value = CInt(superstars.Wrestler.Stats14)
-            HP_1.Value = CInt(superstars.Wrestler.Stats15)
-            HP_2.Value = CInt(superstars.Wrestler.Stats16)
-            HP_3.Value = CInt(superstars.Wrestler.Stats17)
-            HP_4.Value = CInt(superstars.Wrestler.Stats18)
+            Stat_1.Value = SelectedWrestler.Wrestler.Stats1
+            Stat_2.Value = SelectedWrestler.Wrestler.Stats2
+            Stat_3.Value = SelectedWrestler.Wrestler.Stats3
+            Stat_4.Value = SelectedWrestler.Wrestler.Stats4
+            Stat_5.Value = SelectedWrestler.Wrestler.Stats5
+            Stat_6.Value = SelectedWrestler.Wrestler.Stats6
+            Stat_7.Value = SelectedWrestler.Wrestler.Stats7
+            Stat_8.Value = SelectedWrestler.Wrestler.Stats8
+            Stat_9.Value = SelectedWrestler.Wrestler.Stats9
+            Stat_10.Value = SelectedWrestler.Wrestler.Stats10
+            Stat_11.Value = SelectedWrestler.Wrestler.Stats11
+            Stat_12.Value = SelectedWrestler.Wrestler.Stats12
+            Stat_13.Value = SelectedWrestler.Wrestler.Stats13
+            Stat_14.Value = SelectedWrestler.Wrestler.Stats14
+            HP_1.Value = SelectedWrestler.Wrestler.Stats15
+            HP_2.Value = SelectedWrestler.Wrestler.Stats16
+            HP_3.Value = SelectedWrestler.Wrestler.Stats17
+            HP_4.Value = SelectedWrestler.Wrestler.Stats18
 
-            Abilitiy_1.SelectedIndex = CInt(superstars.Wrestler.A1)
-            Abilitiy_2.SelectedIndex = CInt(superstars.Wrestler.A2)
-            Abilitiy_3.SelectedIndex = CInt(superstars.Wrestler.A3)
-            Abilitiy_4.SelectedIndex = CInt(superstars.Wrestler.A4)
-            Abilitiy_5.SelectedIndex = CInt(superstars.Wrestler.A5)
-            Abilitiy_6.SelectedIndex = CInt(superstars.Wrestler.A6)
-            Abilitiy_7.SelectedIndex = CInt(superstars.Wrestler.A7)
-            Abilitiy_8.SelectedIndex = CInt(superstars.Wrestler.A8)
+            Abilitiy_1.SelectedIndex = SelectedWrestler.Wrestler.A1
+            Abilitiy_2.SelectedIndex = SelectedWrestler.Wrestler.A2
+            Abilitiy_3.SelectedIndex = SelectedWrestler.Wrestler.A3
+            Abilitiy_4.SelectedIndex = SelectedWrestler.Wrestler.A4
+            Abilitiy_5.SelectedIndex = SelectedWrestler.Wrestler.A5
+            Abilitiy_6.SelectedIndex = SelectedWrestler.Wrestler.A6
+            Abilitiy_7.SelectedIndex = SelectedWrestler.Wrestler.A7
+            Abilitiy_8.SelectedIndex = SelectedWrestler.Wrestler.A8
 
-            IDs_1.Text = CType(superstars.Wrestler.ID1, IDs).ToString.Replace("_", " ")
-            IDs_2.Text = CType(superstars.Wrestler.ID2, IDs).ToString.Replace("_", " ")
-            IDs_3.Text = CType(superstars.Wrestler.ID3, IDs).ToString.Replace("_", " ")
-            IDs_4.Text = CType(superstars.Wrestler.ID4, IDs).ToString.Replace("_", " ")
-            IDs_5.Text = CType(superstars.Wrestler.ID5, IDs).ToString.Replace("_", " ")
-            IDs_6.Text = CType(superstars.Wrestler.ID6, IDs).ToString.Replace("_", " ")
-            IDs_7.Text = CType(superstars.Wrestler.ID7, IDs).ToString.Replace("_", " ")
-            IDs_8.Text = CType(superstars.Wrestler.ID8, IDs).ToString.Replace("_", " ")
-            IDs_9.Text = CType(superstars.Wrestler.ID9, IDs).ToString.Replace("_", " ")
-            IDs_10.Text = CType(superstars.Wrestler.ID10, IDs).ToString.Replace("_", " ")
+            IDs_1.Text = CType(SelectedWrestler.Wrestler.ID1, IDs).ToString.Replace("_", " ")
+            IDs_2.Text = CType(SelectedWrestler.Wrestler.ID2, IDs).ToString.Replace("_", " ")
+            IDs_3.Text = CType(SelectedWrestler.Wrestler.ID3, IDs).ToString.Replace("_", " ")
+            IDs_4.Text = CType(SelectedWrestler.Wrestler.ID4, IDs).ToString.Replace("_", " ")
+            IDs_5.Text = CType(SelectedWrestler.Wrestler.ID5, IDs).ToString.Replace("_", " ")
+            IDs_6.Text = CType(SelectedWrestler.Wrestler.ID6, IDs).ToString.Replace("_", " ")
+            IDs_7.Text = CType(SelectedWrestler.Wrestler.ID7, IDs).ToString.Replace("_", " ")
+            IDs_8.Text = CType(SelectedWrestler.Wrestler.ID8, IDs).ToString.Replace("_", " ")
+            IDs_9.Text = CType(SelectedWrestler.Wrestler.ID9, IDs).ToString.Replace("_", " ")
+            IDs_10.Text = CType(SelectedWrestler.Wrestler.ID10, IDs).ToString.Replace("_", " ")
 
             ' Any nonzero Attire_1 counts as on. The check box holds no other state, so 1 and 2
             ' both show checked.
-            Attire_Toggle.Checked = superstars2.Wrestler.Attire_1 <> 0
-            Attire_List.Text = CType(superstars.Wrestler.Attire_2, IDs).ToString.Replace("_", " ")
+            Attire_Toggle.Checked = SelectedWrestler.Wrestler.Attire_1 <> 0
+            Attire_List.Text = CType(SelectedWrestler.Wrestler.Attire_2, IDs).ToString.Replace("_", " ")
         End If
     End Sub
 

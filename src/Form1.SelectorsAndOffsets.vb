@@ -792,8 +792,8 @@ Partial Public Class Form1
         If Not String.IsNullOrEmpty(OFD.FileName) Then
             ' Stables must be written before WWE.Save() is called, or the serialised bytes will
             ' not contain them.
-            For Each List As Stable_List In Get_Stables2
-                WriteStables(List.Stable_Offset, List.Stab)
+            For Each Stable As Stable_List In Get_Stables2
+                WriteStables(Stable.Stable_Offset, Stable.Stab)
             Next
             If OFD.FileName = Nothing Then
             Else
@@ -836,30 +836,27 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Name_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Name_List.SelectedIndexChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim L As WList = CType(List_1.SelectedItem, WList)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' Enum.Parse is case-sensitive and throws ArgumentException when the text, with spaces
             ' turned into underscores, is not a member name. Empty text throws too.
-            Dim ENU As UInt16 = DirectCast([Enum].Parse(GetType(Names), Name_List.Text.Replace(" ", "_")), Names)
-            L.Wrestler.Name = ENU
+            SelectedWrestler.Wrestler.Name = DirectCast([Enum].Parse(GetType(Names), Name_List.Text.Replace(" ", "_")), Names)
         End If
     End Sub
 
     Private Sub E_Name_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles E_Name_List.SelectedIndexChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim L As WList = CType(List_1.SelectedItem, WList)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' The numeric ENames value is stored, so "The Rock" becomes 6100.
-            Dim ENU As UInt16 = DirectCast([Enum].Parse(GetType(ENames), E_Name_List.Text.Replace(" ", "_")), ENames)
-            L.Wrestler.NameE = ENU
+            SelectedWrestler.Wrestler.NameE = DirectCast([Enum].Parse(GetType(ENames), E_Name_List.Text.Replace(" ", "_")), ENames)
         End If
     End Sub
 
     Private Sub C_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles C_List.SelectedIndexChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim L As WList = CType(List_1.SelectedItem, WList)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' This list parses against IDs, not ENames, so "The Rock" stores 100 and "Slot 1"
             ' stores 0.
-            Dim ENU As UInt16 = DirectCast([Enum].Parse(GetType(IDs), C_List.Text.Replace(" ", "_")), IDs)
-            L.Wrestler.NameC = ENU
+            SelectedWrestler.Wrestler.NameC = DirectCast([Enum].Parse(GetType(IDs), C_List.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 #End Region
@@ -890,29 +887,28 @@ Partial Public Class Form1
     End Sub
     Private Sub Height_1_ValueChanged(sender As Object, e As EventArgs) Handles Height_1.ValueChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim H As WList = CType(List_1.SelectedItem, WList)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' CUShort throws OverflowException for a value below 0 or above 65535. Only the
             ' trackbar's Minimum and Maximum keep Value inside that range.
-            H.Wrestler.Height = CUShort(Height_1.Value)
+            SelectedWrestler.Wrestler.Height = CUShort(Height_1.Value)
         End If
     End Sub
 
     Private Sub Attire_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Attire_List.SelectedIndexChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim L As WList = CType(List_1.SelectedItem, WList)
-            Dim ENU As UInt16 = DirectCast([Enum].Parse(GetType(IDs), Attire_List.Text.Replace(" ", "_")), IDs)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' Attire_2 takes the raw IDs value. That can be a wrestler id, a slot (Slot_1 to
             ' Slot_100 stored as 0 to 99), Empty (512) or Vacant (1024).
-            L.Wrestler.Attire_2 = ENU
+            SelectedWrestler.Wrestler.Attire_2 = DirectCast([Enum].Parse(GetType(IDs), Attire_List.Text.Replace(" ", "_")), IDs)
         End If
     End Sub
 
     Private Sub Attire_Toggle_CheckedChanged(sender As Object, e As EventArgs) Handles Attire_Toggle.CheckedChanged
         If Not List_1.SelectedIndex = -1 Then
-            Dim L As WList = CType(List_1.SelectedItem, WList)
+            Dim SelectedWrestler As WList = CType(List_1.SelectedItem, WList)
             ' CByte(True) is 255 in Visual Basic, not 1. Attire_1 therefore becomes 255 when
             ' checked and 0 when unchecked.
-            L.Wrestler.Attire_1 = CByte(Attire_Toggle.Checked)
+            SelectedWrestler.Wrestler.Attire_1 = CByte(Attire_Toggle.Checked)
         End If
     End Sub
 End Class
