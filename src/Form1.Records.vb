@@ -187,6 +187,7 @@ Partial Public Class Form1
         Catch ex As Exception
 
         End Try
+        Return False
     End Function
 
 

@@ -221,8 +221,6 @@ Partial Public Class Form1
                 SaveCharacter(Get_Caws2(x).Offset, Get_Caws2(x).Wrestler)
             Next
 
-            If OFD.FileName = Nothing Then Exit Sub
-
             SR.Replace(WWE.Save, SR.EmbeddedFiles(0).Name)
             SR.Finish()
             SR.Close()
@@ -362,8 +360,6 @@ Partial Public Class Form1
             For Each Title As Title_List In Get_CTitles2
                 WriteTitles(Title.Offset, Title.TitleStats)
             Next
-
-            If OFD.FileName = Nothing Then Exit Sub
 
             SR.Replace(WWE.Save, SR.EmbeddedFiles(0).Name)
             SR.Finish()

@@ -795,19 +795,16 @@ Partial Public Class Form1
             For Each Stable As Stable_List In Get_Stables2
                 WriteStables(Stable.Stable_Offset, Stable.Stab)
             Next
-            If OFD.FileName = Nothing Then
-            Else
-                ' The package's first embedded file is replaced under its own name, so the file
-                ' name inside the package does not change.
-                SR.Replace(WWE.Save(), SR.EmbeddedFiles(0).Name)
-                ' All changes must be in the package before Finish. Nothing is written to SR after
-                ' this point.
-                SR.Finish()
-                SR.Close()
-                ' WWE is closed only after its data has been taken by Save(). Nothing in this
-                ' handler reopens SR or WWE.
-                WWE.Close()
-            End If
+            ' The package's first embedded file is replaced under its own name, so the file
+            ' name inside the package does not change.
+            SR.Replace(WWE.Save(), SR.EmbeddedFiles(0).Name)
+            ' All changes must be in the package before Finish. Nothing is written to SR after
+            ' this point.
+            SR.Finish()
+            SR.Close()
+            ' WWE is closed only after its data has been taken by Save(). Nothing in this
+            ' handler reopens SR or WWE.
+            WWE.Close()
         End If
     End Sub
 
