@@ -313,7 +313,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Superstar_btn_Click_1(sender As System.Object, e As System.EventArgs) Handles Superstar_btn.Click
+    Private Sub Superstar_btn_Click(sender As System.Object, e As System.EventArgs) Handles Superstar_btn.Click
         Import_List.Items.Clear()
         Name_Panel_1.Enabled = True
         Name_Panel_2.Enabled = True
@@ -331,7 +331,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Divas_btn_Click_1(sender As System.Object, e As System.EventArgs) Handles Divas_btn.Click
+    Private Sub Divas_btn_Click(sender As System.Object, e As System.EventArgs) Handles Divas_btn.Click
         Import_List.Items.Clear()
         Name_Panel_1.Enabled = True
         Name_Panel_2.Enabled = True
@@ -349,7 +349,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Caws_btn_Click_1(sender As System.Object, e As System.EventArgs) Handles Caws_btn.Click
+    Private Sub Caws_btn_Click(sender As System.Object, e As System.EventArgs) Handles Caws_btn.Click
         Import_List.Items.Clear()
         Name_Panel_1.Enabled = False
         Name_Panel_2.Enabled = False
@@ -366,7 +366,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DLCs_btn_Click_1(sender As System.Object, e As System.EventArgs) Handles DLCs_btn.Click
+    Private Sub DLCs_btn_Click(sender As System.Object, e As System.EventArgs) Handles DLCs_btn.Click
         Import_List.Items.Clear()
         Name_Panel_1.Enabled = True
         Name_Panel_2.Enabled = True
