@@ -156,8 +156,7 @@ Public Class WWE2K16
         io.WriteInt32(decompressedSize_, False)
         io.WriteBytes(data)
         io.Position = 0
-        Dim gameData As Byte() = io.ReadBytes(CInt(io.Length))
-        Return gameData
+        Return io.ReadBytes(CInt(io.Length))
     End Function
 
     Public Sub Close()
