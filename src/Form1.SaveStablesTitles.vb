@@ -75,7 +75,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Rebuilds List_1 from all four loaders: SelectedWrestler, divas, DLC and NPCs. The name panels and
+    ''' Rebuilds List_1 from all four loaders: superstars, divas, DLC and NPCs. The name panels and
     ''' height are enabled here and the attire panel disabled.
     ''' </summary>
     Private Sub Everyone_btn_Click(sender As Object, e As EventArgs) Handles Everyone_btn.Click
